@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CcB2VOff_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CcC2Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CcC1VOff_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CcC1VOn_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CcC1Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CcC1Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents UtilOpMode_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents UtilDisplayBpm_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents UtilGlobalPreset_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents NULL_Label As System.Windows.Forms.Label
+    Friend WithEvents UtilLpOnMute_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents UtilLp9SendSprit_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents UtilLp9Return_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents UtilLp8Return_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents UtilIsoOutSource_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents UtilHoldBankDown_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents UtilFs2_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents UtilFs1_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents UtilXpdlRate_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents UtilTempoSyncTime_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents UtilTempoSyncWith_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents UtilDupPcSend_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents UtilMaxBankNum_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents UtilMutePosition_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents UtilClickless_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents List_AvPreset As System.Windows.Forms.ListBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Pc7Msb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc7Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc6Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc6Lsb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc6Msb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc6Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc5Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc5Lsb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc5Msb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc5Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc4Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc4Lsb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc4Msb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc4Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc3Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc3Lsb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc3Msb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc3Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc2Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc2Lsb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc2Msb_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Pc2Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents PCCHLabel As System.Windows.Forms.Label
+    Protected WithEvents PCcTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Cc1Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc8Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc1Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc8Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc1Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc8Ch_CmbBox As System.Windows.Forms.ComboBox
+End Class

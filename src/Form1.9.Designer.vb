@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cc2Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc7Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc2Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc7Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc2Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc7Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc3Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc6Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc3Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc6Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc3Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc6Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc4Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc5Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc4Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc5Num_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc4Val_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Cc5Ch_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents PresetBpmPanel As System.Windows.Forms.Panel
+    Friend WithEvents BpmPBpm_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents BpmPSel_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PresetXpdlPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents XpdlPBeg_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents XpdlPMin_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents XpdlPNum_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents XpdlPMax_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents XpdlPSel_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents XpdlPCh_CmbBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PresetIaPanel As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Order0000_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Signal0000_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Order0001_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Signal0001_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Order0002_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Signal0002_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Signal0802_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Signal0801_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Signal0800_PB As System.Windows.Forms.PictureBox
+    Friend WithEvents Order0702_PB As System.Windows.Forms.PictureBox
+End Class
