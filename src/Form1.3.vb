@@ -76,11 +76,11 @@ Partial Public Class Form1
         Else
         End If
 
-        MOUTComboBox.Text = NameOutputDevice
-        MINComboBox.Text = NameInputDevice
+        MOUTComboBox.Text = MidiGetDeviceNameOutput()
+        MINComboBox.Text = MidiGetDeviceNameInput()
 
-        MidiInDeviceNameSet(NameInputDevice)
-        MidiOutDeviceNameSet(NameOutputDevice)
+        MidiInDeviceNameSet(MidiGetDeviceNameInput())
+        MidiOutDeviceNameSet(MidiGetDeviceNameOutput())
 
         ' The lists are then shown as "None", so the user must pick a device before a MIDI
         ' transfer passes the index-0 checks.
