@@ -58,6 +58,12 @@ Module Ui
         control.GetType().GetMethod(eventMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {args})
     End Sub
 
+    ''' <summary>Selects a list's item with a click, or a double click, as the user does.</summary>
+    Public Sub Pick(ByVal list As ListBox, ByVal index As Integer, Optional ByVal clicks As Integer = 1)
+        list.SelectedIndex = index
+        Raise(list, If(clicks = 2, "OnMouseDoubleClick", "OnMouseClick"), New MouseEventArgs(MouseButtons.Left, clicks, 0, 0, 0))
+    End Sub
+
     ''' <summary>Lets the message loop run until the condition holds.</summary>
     Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 120)
         Dim limit As Date = Now.AddSeconds(seconds)
