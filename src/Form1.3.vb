@@ -83,9 +83,12 @@ Partial Public Class Form1
         MidiOutDeviceNameSet(MidiGetDeviceNameOutput())
 
         ' The lists are then shown as "None", so the user must pick a device before a MIDI
-        ' transfer passes the index-0 checks.
+        ' transfer passes the index-0 checks. Setting the texts above ran the handlers, which
+        ' lock a list on a real device, so both are unlocked for that pick.
         MINComboBox.Text = "None"
         MOUTComboBox.Text = "None"
+        MINComboBox.Enabled = True
+        MOUTComboBox.Enabled = True
 
         PictureBox1.Image = My.Resources.editor
 

@@ -30,8 +30,7 @@ Public Class FileMenuTests
     <Fact>
     Public Sub StartShowsTheFactoryData()
         Ui.Run(Sub()
-                   Global.ElviNix.My.MyProject.Forms.Form1 = Nothing
-                   Dim main As Form1 = Ui.Editor()
+                   Dim main As Form1 = Ui.Editor(restart:=True)
                    Assert.True(main.MenuStrip1.Visible)
                    Assert.False(main.ProgressBar4.Visible)
                    Assert.Equal(3, main.TabControl1.TabPages.Count)

@@ -45,8 +45,9 @@ Module Ui
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>The main window as the program starts it, past its splash.</summary>
-    Public Function Editor() As ElviNix.Form1
+    ''' <summary>The main window as the program starts it, past its splash; restart closes the running one first.</summary>
+    Public Function Editor(Optional ByVal restart As Boolean = False) As ElviNix.Form1
+        If restart Then ElviNix.My.MyProject.Forms.Form1 = Nothing
         Dim main As ElviNix.Form1 = ElviNix.My.MyProject.Forms.Form1
         If Not main.Visible Then main.Show()
         WaitFor(Function() main.TabControl1.Visible)
