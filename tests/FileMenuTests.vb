@@ -17,14 +17,12 @@ Public Class FileMenuTests
     End Function
 
     ''' <summary>The factory image, with preset 0's title replaced.</summary>
-    Private Function ImageFile(ByVal main As Form1, ByVal title As String) As String
+    Friend Shared Function FactoryImage(ByVal main As Form1, ByVal title As String) As Byte()
         main.NewTool()
         main.MakeOutputFile()
         Dim image As Byte() = CType(MdlGlobalConstant.OutBuffer.Clone(), Byte())
         Encoding.ASCII.GetBytes(title.PadRight(12)).CopyTo(image, 9 + 104)
-        Dim file As String = Path.Combine(Folder, "image.syx")
-        IO.File.WriteAllBytes(file, image)
-        Return file
+        Return image
     End Function
 
     <Fact>
@@ -60,7 +58,8 @@ Public Class FileMenuTests
     Public Sub OpenShowsAValidFileAndRefusesOthers()
         Ui.Run(Sub()
                    Dim main As Form1 = Ui.Editor()
-                   Dim file As String = ImageFile(main, "OPENED")
+                   Dim file As String = Path.Combine(Folder, "image.syx")
+                   IO.File.WriteAllBytes(file, FactoryImage(main, "OPENED"))
                    Ui.Answers.Enqueue(file)
                    main.OpenToolStripMenuItem.PerformClick()
                    Assert.Equal(" BK01 PRST1 : OPENED      ", main.List_Preset.Items(0))

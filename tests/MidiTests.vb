@@ -1,6 +1,5 @@
 Imports System.IO
 Imports ElviNix
-Imports ElviNix.MdlGlobalConstant
 
 ''' <summary>
 ''' Jobs 13-16, through the MIDI stand-in of stubs/Midi, whose unit keeps its memory in
@@ -84,9 +83,7 @@ Public Class MidiTests
     Public Sub LoadShowsTheUnitsDataAndRefusesBadOrPartialData()
         Ui.Run(Sub()
                    Dim main As Form1 = Connected()
-                   main.MakeOutputFile()
-                   Dim image As Byte() = CType(OutBuffer.Clone(), Byte())
-                   Text.Encoding.ASCII.GetBytes("FROM UNIT   ").CopyTo(image, 9 + 104)
+                   Dim image As Byte() = FileMenuTests.FactoryImage(main, "FROM UNIT")
                    Text.Encoding.ASCII.GetBytes("UNIT SONG   ").CopyTo(image, 361 * 138 + 9 + 48)
                    image(511 * 138 + 9 + 9) = 2
                    Dim unitFile As String = Path.Combine(Unit, "unit.syx")

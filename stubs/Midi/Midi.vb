@@ -69,13 +69,13 @@ Public Class OutputDevice
 
     Public Sub SendSysEx(ByVal data As Byte())
         Dim header As Byte() = {&HF0, &H0, &H21, &H6, &H0, &H6}
-        Dim isUnits As Boolean = data.Length >= 8 AndAlso data.Take(6).SequenceEqual(header)
-        If isUnits And data.Length = 138 AndAlso data(6) = &H7F Then
+        Dim forUnit As Boolean = data.Length >= 8 AndAlso data.Take(6).SequenceEqual(header)
+        If forUnit AndAlso data.Length = 138 AndAlso data(6) = &H7F Then
             Using unitFile As New FileStream(Unit.FilePath("unit.syx"), FileMode.OpenOrCreate)
                 unitFile.Position = (data(7) * 128 + data(8)) * 138
                 unitFile.Write(data, 0, data.Length)
             End Using
-        ElseIf isUnits And data.Length = 8 AndAlso data(6) = &H10 AndAlso data(7) = &HF7 Then
+        ElseIf forUnit AndAlso data.Length = 8 AndAlso data(6) = &H10 AndAlso data(7) = &HF7 Then
             Unit.DumpRequested = True
             For Each device As InputDevice In InputDevice.InstalledDevices
                 device.AnswerDumpRequest()
