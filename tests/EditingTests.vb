@@ -76,12 +76,20 @@ Public Class EditingTests
                    SysExBuffer(461, 0) = 9
                    Ui.Answers.Enqueue("Yes")
                    main.PresetCopy_Btn.PerformClick()
+                   Assert.Equal(Bytes(2, 0, 128), Bytes(10, 0, 128))
+                   PickLoop(2)
+                   main.RightShiftBtn.PerformClick()
+                   main.PresetCopy_CmbBox.SelectedIndex = 361
+                   Ui.Answers.Enqueue("Yes")
+                   main.PresetCopy_Btn.PerformClick()
+                   Assert.Equal(Bytes(2, 8, 24), Bytes(300, 8, 24))
+                   Assert.Equal({0, 2, 1, 3}, Bytes(300, 8, 4))
+                   Assert.Equal(" BK61 PRST1 :   BK61 PRST1", main.List_Preset.Items(300))
                    main.TabControl1.SelectedTab = main.TabPage3
                    For Each copy As Button In {main.SongCopy_Btn, main.SetCopy_Btn}
                        Ui.Answers.Enqueue("Yes")
                        copy.PerformClick()
                    Next
-                   Assert.Equal(Bytes(2, 0, 128), Bytes(10, 0, 128))
                    Assert.Equal(" BK03 PRST1 :   BK01 PRST3", main.List_Preset.Items(10))
                    Assert.Equal(Bytes(361, 0, 128), Bytes(366, 0, 128))
                    Assert.Equal(" SONG 06 :       SONG01", main.List_Song.Items(5))
