@@ -6,7 +6,8 @@ Imports System.Threading
 ''' Runs every test on one thread, as the program runs on its one UI thread: the forms' default
 ''' instances (My.Forms) belong to the thread that made them. While a test runs, the dialogs that
 ''' the program opens are answered from Answers, as a user would answer them, and each is recorded
-''' in Shown; a dialog that no answer was queued for is cancelled (or answered No or OK where it has no Cancel).
+''' in Shown; a dialog that no answer was queued for is cancelled, or answered No or OK where it
+''' has no Cancel.
 ''' </summary>
 Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
