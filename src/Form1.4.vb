@@ -49,9 +49,8 @@ Partial Public Class Form1
         DialogResult = Dialog_open.ShowDialog()         ' Open the dialog box
 
         If (DialogResult = Windows.Forms.DialogResult.OK) Then          ' When push OK
-            OpenFileName = Dialog_open.FileName                         ' Get open file path name 
             ' Settings and Setup Dump
-            MakeInBuffer(OpenFileName)                  ' Open file
+            MakeInBuffer(Dialog_open.FileName)          ' Open file
 
             ' On rejection only InBuffer and FileBufferTest have been written, so the data and
             ' display from the previous open stay as they were. ErrorCheck is reset so the next
@@ -71,6 +70,7 @@ Partial Public Class Form1
                 MessageBox.Show("       Invalid Data !!!", "ERROR") ' Pop up error message
                 Exit Sub
             End If
+            OpenFileName = Dialog_open.FileName                         ' Get open file path name 
             ArrangeData()
 
             ' set initial value to each berekets-----------

@@ -78,6 +78,12 @@ Public Class FileMenuTests
                    Next
                    Assert.Equal({"ERROR: Invalid Data !!!", "ERROR: Invalid Data !!!"}, Ui.Shown.Where(Function(s) s.StartsWith("ERROR")))
                    Assert.Equal(" BK01 PRST1 : OPENED      ", main.List_Preset.Items(0))
+
+                   ' Save still writes over the file the data came from, not a refused one.
+                   TypeTitle(main, "EDITED")
+                   main.SaveToolStripMenuItem.PerformClick()
+                   Assert.Equal("EDITED      ", TitleAt(IO.File.ReadAllBytes(file), 0))
+                   Assert.Equal(good, IO.File.ReadAllBytes(badRecord))
                End Sub)
     End Sub
 
