@@ -16,16 +16,18 @@ Module Ui
     Public ReadOnly Shown As New List(Of String)
 
     Public Sub Run(ByVal test As Action)
-        If Worker Is Nothing Then
-            Worker = New Thread(Sub()
-                                    For Each item As Action In Work.GetConsumingEnumerable()
-                                        item()
-                                    Next
-                                End Sub)
-            Worker.IsBackground = True
-            Worker.SetApartmentState(ApartmentState.STA)
-            Worker.Start()
-        End If
+        SyncLock Work
+            If Worker Is Nothing Then
+                Worker = New Thread(Sub()
+                                        For Each item As Action In Work.GetConsumingEnumerable()
+                                            item()
+                                        Next
+                                    End Sub)
+                Worker.IsBackground = True
+                Worker.SetApartmentState(ApartmentState.STA)
+                Worker.Start()
+            End If
+        End SyncLock
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim()
         Work.Add(Sub()
