@@ -213,8 +213,7 @@ Partial Public Class Form1
         If (YNCancelMsgResult = 0 Or YNCancelMsgResult = 2) Then
             NewTool()
         ElseIf (YNCancelMsgResult = 1) Then
-            SaveAsTool()
-            NewTool()
+            If SaveAsTool() Then NewTool()
         Else
             Exit Sub
         End If
@@ -318,8 +317,7 @@ Partial Public Class Form1
         If (YNCancelMsgResult = 0 Or YNCancelMsgResult = 2) Then
             ExitTool()
         ElseIf (YNCancelMsgResult = 1) Then
-            SaveAsTool()
-            ExitTool()
+            If SaveAsTool() Then ExitTool()
         Else
             Exit Sub
         End If
@@ -338,7 +336,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Sub SaveAsTool()
+    ''' <summary>Returns True once the data is written, False when the dialog is cancelled.</summary>
+    Function SaveAsTool() As Boolean
 
         MakeOutputFile()
         Dim SaveFileDialog1 As New SaveFileDialog
@@ -355,10 +354,12 @@ Partial Public Class Form1
                 OpenFileName = SaveFileDialog1.FileName
                 fs.Close()
                 File.WriteAllBytes(OpenFileName, OutBuffer)
+                Return True
             End If
         End If
+        Return False
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Builds 512 records of 138 bytes, 70656 bytes in all. Bytes 0-6 and 137 come from FileBuffer,
@@ -441,40 +442,43 @@ Partial Public Class Form1
 
         FileOpen(1, S_FirmwareFileName, OpenMode.Binary)
 
-        For c = 0 To 1000000
+        ' The file is closed even when a read passes its end.
+        Try
+            For c = 0 To 1000000
 
-            Dim _Data As Byte
+                Dim _Data As Byte
 
-            ' In Binary mode, each FileGet into a Byte reads exactly one byte.
-            FileGet(1, _Data)
+                ' In Binary mode, each FileGet into a Byte reads exactly one byte.
+                FileGet(1, _Data)
 
-            FirmwareBuffer(a1, a2) = _Data
+                FirmwareBuffer(a1, a2) = _Data
 
-            If (_Data = 247) Then
-                ' A row whose bytes 13 and 14 are 48 and 49 is the last row read. Bytes after it
-                ' are ignored.
-                If FirmwareBuffer(a1, 13) = 48 And FirmwareBuffer(a1, 14) = 49 Then
-                    EOF_on = 1
+                If (_Data = 247) Then
+                    ' A row whose bytes 13 and 14 are 48 and 49 is the last row read. Bytes after it
+                    ' are ignored.
+                    If FirmwareBuffer(a1, 13) = 48 And FirmwareBuffer(a1, 14) = 49 Then
+                        EOF_on = 1
+                    End If
+                    ' Stores the position of the 247 byte, which is the row length minus one. A
+                    ' 20-byte message stores 19.
+                    FirmwareRow(a1) = a2 ' syx each line
+                    a1 = a1 + 1
+                    a2 = 0
+                Else
+                    a2 = a2 + 1
                 End If
-                ' Stores the position of the 247 byte, which is the row length minus one. A
-                ' 20-byte message stores 19.
-                FirmwareRow(a1) = a2 ' syx each line
-                a1 = a1 + 1
-                a2 = 0
-            Else
-                a2 = a2 + 1
-            End If
 
-            If (EOF_on = 1) Then
-                Exit For
-            End If
+                If (EOF_on = 1) Then
+                    Exit For
+                End If
 
-        Next c
+            Next c
+        Finally
+            FileClose(1)
+        End Try
 
         ' a1 was already advanced past the final row, so this is the index of that row.
         FirmwareLine = a1 - 1
-
-        FileClose(1)
 
     End Sub
 

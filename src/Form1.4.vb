@@ -24,12 +24,12 @@ Partial Public Class Form1
             End Select
         End If
 
-        ' Cancel (3) matches neither branch, so nothing is opened. Yes saves first and then opens.
+        ' Cancel (3) matches neither branch, so nothing is opened. Yes saves first and then opens,
+        ' unless the save dialog is cancelled.
         If MsgReturn = 0 Or MsgReturn = 2 Then   '  Open function
             OpenTool() 'Open Sub
         ElseIf MsgReturn = 1 Then                ' Save and open function
-            SaveAsTool()
-            OpenTool() 'Open Sub 
+            If SaveAsTool() Then OpenTool() 'Open Sub 
         End If
 
     End Sub

@@ -15,7 +15,8 @@ Partial Public Class Form1
         Dim LoopZ As Integer
         Dim SysExIndex As Integer
         Dim SelectIndex As Integer
-        SelectIndex = TextBox1.Text
+        ' A row number that is no record, 0 to 511, shows nothing.
+        If Not Integer.TryParse(TextBox1.Text, SelectIndex) OrElse SelectIndex < 0 OrElse SelectIndex > 511 Then Exit Sub
         LoopX = 0
         Do
             LoopZ = 0
@@ -79,7 +80,7 @@ Partial Public Class Form1
             If Len(Hex(FirmwareBuffer(SelectIndex, SysExIndex))) = 1 Then
                 Resualt_Array4 = Resualt_Array4 + "0" + Hex(FirmwareBuffer(SelectIndex, SysExIndex)) + "  "
             Else
-                Resualt_Array4 = Resualt_Array4 + Hex(FirmwareBuffer(SelectIndex, SysExIndex)) + " "
+                Resualt_Array4 = Resualt_Array4 + Hex(FirmwareBuffer(SelectIndex, SysExIndex)) + "  "
             End If
             SysExIndex = SysExIndex + 1
         Loop Until SysExIndex > 49

@@ -36,6 +36,8 @@ Public Class Form3
         Dim Buf() As Byte
 
 
+        ' A click while a transfer runs, dispatched by its DoEvents, starts no second transfer.
+        If UpdateClick = 1 Then Exit Sub
 
 
 

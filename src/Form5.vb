@@ -93,6 +93,7 @@ Public Class Form5
 
         ElseIf ProcessCancel = 1 Then
             ProcessCancel = 0
+            Call mdlMidi.MidiReadExStop()
             LoadProgressBar.Value = 0
             Timer2.Stop()
             Form1.TabControl1.Enabled = True

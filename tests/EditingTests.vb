@@ -243,4 +243,16 @@ Public Class EditingTests
                    Assert.Equal({0, &H61, 2, 3, 7, 6, 5, &H64}, Bytes(0, 8, 8))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TestModeCheckSkipsARowNumberThatIsNoRecord()
+        Ui.Run(Sub()
+                   Dim main As Form1 = Fresh()
+                   For Each row As String In {"", "513", "7"}
+                       main.TextBox1.Text = row
+                       Ui.Raise(main.Button1, "OnClick", EventArgs.Empty)
+                   Next
+                   Assert.StartsWith("000:", main.RichTextBox1.Text)
+               End Sub)
+    End Sub
 End Class

@@ -46,6 +46,11 @@ Public Class FileMenuTests
                    Dim main As Form1 = Ui.Editor()
                    main.NewTool()
                    TypeTitle(main, "EDITED")
+                   ' Yes, then Cancel in the save dialog, keeps the edit.
+                   Ui.Answers.Enqueue("Yes")
+                   main.NewToolStripMenuItem.PerformClick()
+                   Assert.Equal("EDITED", main.TxtPresetTitle.Text)
+                   Ui.Shown.Clear()
                    Ui.Answers.Enqueue("No")
                    main.NewToolStripMenuItem.PerformClick()
                    Assert.Equal({"WARNING: Do you want to save?"}, Ui.Shown)
@@ -82,6 +87,11 @@ Public Class FileMenuTests
                    ' Save still writes over the file the data came from, not a refused one.
                    TypeTitle(main, "EDITED")
                    main.SaveToolStripMenuItem.PerformClick()
+                   ' Yes, then Cancel in the save dialog, opens nothing.
+                   Ui.Shown.Clear()
+                   Ui.Answers.Enqueue("Yes")
+                   main.OpenToolStripMenuItem.PerformClick()
+                   Assert.Equal({"WARNING: Do you want to save?", "Save As SysEx File: "}, Ui.Shown)
                    Assert.Equal("EDITED      ", TitleAt(IO.File.ReadAllBytes(file), 0))
                    Assert.Equal(good, IO.File.ReadAllBytes(badRecord))
                End Sub)
@@ -116,6 +126,11 @@ Public Class FileMenuTests
                    Dim main As Form1 = Ui.Editor()
                    main.NewTool()
                    TypeTitle(main, "UNSAVED")
+                   ' Yes, then Cancel in the save dialog, keeps the window open.
+                   Ui.Answers.Enqueue("Yes")
+                   main.ExitToolStripMenuItem.PerformClick()
+                   Assert.False(main.IsDisposed)
+                   Ui.Shown.Clear()
                    Ui.Answers.Enqueue("Cancel")
                    main.ExitToolStripMenuItem.PerformClick()
                    Assert.False(main.IsDisposed)

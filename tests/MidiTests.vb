@@ -83,10 +83,22 @@ Public Class MidiTests
     Public Sub LoadShowsTheUnitsDataAndRefusesBadOrPartialData()
         Ui.Run(Sub()
                    Dim main As Form1 = Connected()
+                   ' Cancel while the unit sends nothing ends the read: what the unit sends later
+                   ' is not taken in.
+                   Ui.Answers.Enqueue("Yes")
+                   main.FromEFXLEToolStripMenuItem.PerformClick()
+                   Dim waiting As Form5 = Global.ElviNix.My.MyProject.Forms.Form5
+                   Ui.WaitFor(Function() waiting.Timer2.Enabled)
+                   waiting.LoadCancel_Btn.PerformClick()
+                   WaitUntilEnabled(main)
                    Dim image As Byte() = FileMenuTests.FactoryImage(main, "FROM UNIT")
+                   Dim unitFile As String = Path.Combine(Unit, "unit.syx")
+                   File.WriteAllBytes(unitFile, image)
+                   mdlMidi.MidiWriteEx({&HF0, 0, &H21, 6, 0, 6, &H10, &HF7})
+                   Assert.Equal(0, mdlMidi.MidiReadExGetResultSize())
+
                    Text.Encoding.ASCII.GetBytes("UNIT SONG   ").CopyTo(image, 361 * 138 + 9 + 48)
                    image(511 * 138 + 9 + 9) = 2
-                   Dim unitFile As String = Path.Combine(Unit, "unit.syx")
                    File.WriteAllBytes(unitFile, image)
                    Ui.Answers.Enqueue("Yes")
                    main.FromEFXLEToolStripMenuItem.PerformClick()
@@ -128,7 +140,15 @@ Public Class MidiTests
                    File.WriteAllBytes(firmware, rows.SelectMany(Function(r) r).ToArray())
                    Ui.Answers.Enqueue(firmware)
                    main.UpdateFirmwareToolStripMenuItem.PerformClick()
-                   Global.ElviNix.My.MyProject.Forms.Form3.UpdateDump_Btn.PerformClick()
+                   ' A second UPDATE click during the transfer starts no second transfer.
+                   Dim update As Form3 = Global.ElviNix.My.MyProject.Forms.Form3
+                   Dim again As New Windows.Forms.Timer With {.Interval = 20}
+                   AddHandler again.Tick, Sub()
+                                              again.Stop()
+                                              update.UpdateDump_Btn.PerformClick()
+                                          End Sub
+                   again.Start()
+                   update.UpdateDump_Btn.PerformClick()
                    WaitUntilEnabled(main)
                    Assert.Equal(rows.Take(4).SelectMany(Function(r) r), File.ReadAllBytes(Path.Combine(Unit, "firmware.syx")))
                End Sub)
