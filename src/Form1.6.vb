@@ -164,9 +164,7 @@ Partial Public Class Form1
                 End If
                 For i = 0 To 4
                     If PresetInSong(i) = PresetCopy Then
-                        If PresetCopy < 9 Then
-                            List_PresetInSong.Items(i) = " PRST" & i + 1 & " : " & TxtPresetTitle.Text
-                        End If
+                        List_PresetInSong.Items(i) = " PRST" & i + 1 & " : " & TxtPresetTitle.Text
                     End If
                 Next
             Else
@@ -217,7 +215,7 @@ Partial Public Class Form1
             End If
             For i = 0 To 39
                 If SongInSet(i) = SongCopy Then
-                    If SongCopy < 9 Then
+                    If i < 9 Then
                         List_SongInSet.Items(i) = " SONG 0" & i + 1 & " : " & TxtSongTitle.Text
                     Else
                         List_SongInSet.Items(i) = " SONG " & i + 1 & " : " & TxtSongTitle.Text
@@ -367,9 +365,7 @@ Partial Public Class Form1
         End If
         For ir = 0 To 4
             If PresetInSong(ir) = List_Preset.SelectedIndex Then
-                If List_Preset.SelectedIndex < 9 Then
-                    List_PresetInSong.Items(ir) = " PRST" & ir + 1 & " : " & TxtPresetTitle.Text
-                End If
+                List_PresetInSong.Items(ir) = " PRST" & ir + 1 & " : " & TxtPresetTitle.Text
             End If
         Next
 
@@ -460,10 +456,10 @@ Partial Public Class Form1
 
         For ir = 0 To 39
             If SongInSet(ir) = List_Song.SelectedIndex Then
-                If List_Song.SelectedIndex < 9 Then
-                    List_SongInSet.Items(ir) = " SONG 0" & ic0 + 1 & " : " & TxtSongTitle.Text
+                If ir < 9 Then
+                    List_SongInSet.Items(ir) = " SONG 0" & ir + 1 & " : " & TxtSongTitle.Text
                 Else
-                    List_SongInSet.Items(ir) = " SONG " & ic0 + 1 & " : " & TxtSongTitle.Text
+                    List_SongInSet.Items(ir) = " SONG " & ir + 1 & " : " & TxtSongTitle.Text
                 End If
             End If
         Next

@@ -302,8 +302,8 @@ Module mdlMidi
     Public Sub MidiWriteEx(ByVal baBuffer As Byte())            'midi out 데이터 전송(sysex)
 
         Try
-            ' The output port is opened and closed on every call. A missing device or a send error
-            ' is silent, because there is no return value and the Catch is empty.
+            ' The output port is opened and closed on every call, a failed send included. A missing
+            ' device or a send error is silent, because there is no return value.
             _DeviceOpenOutput() 'midi out open
 
             If (_bOutputDeviceOpenedFlag) Then 'midi out open 성공
@@ -314,7 +314,7 @@ Module mdlMidi
             _DeviceCloseOutput()  'midi out close
 
         Catch ex As Exception
-
+            _DeviceCloseOutput()
         End Try
 
     End Sub
