@@ -1,7 +1,7 @@
 Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.PictureBox1.Image = My.Resources.Resources.iconle
+        Me.PictureBox1.Image = My.Resources.iconle
     End Sub
 
     ''' <summary>
