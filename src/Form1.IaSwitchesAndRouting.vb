@@ -378,10 +378,7 @@ Partial Public Class Form1
     End Sub
 
     Sub Display_Routing()
-        Dim RougingData As Integer
         Dim LoopC As Integer
-
-        RougingData = List_Preset.SelectedIndex
 
         For LoopC = 0 To 3
             SelectLp_PicBox(LoopC).Image = SelectLp_Image(LoopC)

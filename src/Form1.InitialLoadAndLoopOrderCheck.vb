@@ -220,11 +220,10 @@ Partial Public Class Form1
         Dim Loop1(2), Loop2(2), Loop3(2), Pattern, TimeB, OffSet1, OffSet2 As Integer
         Dim MatchCounter As Integer
         Dim NumOfStereoOut As Integer
-        Dim N1, N2, HoseiNum As Integer
-        Dim Loop1St, Loop2St, Loop1Ed, Loop2Ed, Loop12St, Loop12Ed As Integer
+        Dim N1, N2 As Integer
+        Dim Loop1St, Loop2St, Loop1Ed, Loop2Ed, Loop12Ed As Integer
         Dim A, B, C, D, E As Boolean
         N1 = 0 : N2 = 0 'N1はポジションを示す（1なら第70行、2なら第71行、3なら第70/71行）
-        HoseiNum = 0
         MatchCounter = 0
         For TimeB = 1 To 8
             Pattern = LoopOrderBf1(N1, TimeB)
@@ -385,11 +384,8 @@ Partial Public Class Form1
     ''' last written one keep their old values.
     ''' </summary>
     Public Sub LoopOrderAddressCheck()
-        Dim Loop1(2), Loop2(2), Loop3(2), Pattern, TimeB, OffSet1, OffSet2 As Integer
-        Dim MatchCounter, Chk1, Chk2 As Integer
-        Dim N1, N2, HoseiNum As Integer
-        Dim Loop1St, Loop2St, Loop1Ed, Loop2Ed, Loop12St, Loop12Ed As Integer
-        Dim A, B, C, D, E As Boolean
+        Dim Chk1, Chk2 As Integer
+        Dim N1, N2 As Integer
         Dim JJ As Integer
         JJ = 0
         N1 = 0 : N2 = 1 'N1はポジションを示す（1なら第70行、2なら第71行、3なら第70/71行）

@@ -233,7 +233,6 @@ Partial Public Class Form1
     ''' </summary>
     Sub SelectCursor()
 
-        Dim i As Integer = 0
         Dim LoopData As Integer = LoopOrderBf1(SelectAddress(0), SelectAddress(1))
         ' The low four bits pick one of 16 images; bit 4 chooses the image set for row 0 only.
         Dim LoopNumber As Integer = LoopData And 15

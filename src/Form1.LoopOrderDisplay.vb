@@ -64,9 +64,6 @@ Partial Public Class Form1
             Bf01(0) = RowLine(0)
             Bf01(1) = RowLine(1)
             Dim LpNo01 As Integer = LoopOrderBf1(Bf01(0), Bf01(1))
-            ' The low nibble groups related numbers: 4, 20 (&H14) and 100 (&H64) all give 4, and
-            ' 5, 21 and 101 all give 5.
-            Dim TmLp01 As Integer = LpNo01 And &HF
 
             RowLineCheck(7) '0=Control Room 1
             Bf02(0) = RowLine(0)
@@ -297,9 +294,7 @@ Partial Public Class Form1
         LoopOrderBf1(1, 9) = &HF
 
         Dim LcIn1 As Integer = 0
-        Dim LpIn1 As Integer = 0
         Dim LcKind As Integer = 0
-        Dim LpCount As Integer = 0
         Dim n As Integer = 1
         ' ia stays 0, so the only way out of this loop is the Exit Sub taken when LpNo3 is 12.
         Do Until ia = 10
@@ -392,7 +387,6 @@ Partial Public Class Form1
                 LpNo3 = RtnBf2
 
                 LoopOrderConvert(LoopOrderBf1(0, n))
-                Dim LcType4 As Integer = RtnBf1
                 Dim LcLpTypeLp As Integer = RtnBf2
 
                 If LcType1 = 0 Then 'left>pickup

@@ -70,7 +70,7 @@ Partial Public Class Form1
     Sub UtilityChanged(ByVal ire0 As Integer)
         ' Every utility value is rebuilt from Utility except the one whose combo changed, so the
         ' other combos' current selections are not read.
-        Dim utl(19) As Integer, utlwk(19) As Integer
+        Dim utl(19) As Integer
         Dim ir As Integer
         For ir = 0 To 18
             If ir = ire0 Then
@@ -80,17 +80,16 @@ Partial Public Class Form1
             End If
         Next
         For ir = 0 To 18
-            utlwk(ir) = utl(ir)
             Utility(ir) = utl(ir)
         Next
         ' Utility settings live in row 511, one byte per setting, in the same 0 to 18 order as the
         ' combos.
         For ir = 0 To 18
-            SysExBuffer(511, ir) = utlwk(ir)
+            SysExBuffer(511, ir) = utl(ir)
         Next
         ' Settings 12 to 14 also feed LpStereo1 entries 0 to 2.
         For ir = 12 To 14
-            LpStereo1(ir - 12) = utlwk(ir)
+            LpStereo1(ir - 12) = utl(ir)
         Next
         ' Only settings 12 and 13 trigger a loop-order recheck and redraw. The cursor is redrawn
         ' only when SelectBit is 1.
@@ -333,8 +332,6 @@ Partial Public Class Form1
         Dim ir As Integer
         Dim ic1 As Integer = 0
         Dim ic2 As String
-        Dim ic3 As Integer = 0
-        Dim sk As String = ""
 
         ic0 = List_Preset.SelectedIndex
         ic2 = RTrim(TxtPresetTitle.Text)
@@ -431,8 +428,6 @@ Partial Public Class Form1
         Dim ir As Integer
         Dim ic1 As Integer = 0
         Dim ic2 As String
-        Dim ic3 As Integer = 0
-        Dim sk As String = ""
 
         ic0 = List_Song.SelectedIndex
         ic2 = RTrim(TxtSongTitle.Text)

@@ -370,7 +370,6 @@ Partial Public Class Form1
         Dim c As Integer = 0
         Dim a1 As Integer = 0
         Dim a2 As Integer = 0
-        Dim a As Integer = 0
 
         ReDim OutBuffer(70655)
 

@@ -14,7 +14,6 @@ Public Class Form5
     Public Sub LoadExe()
         Dim SysExDataRequestMessage As Integer() = {&HF0, &H0, &H21, &H6, &H0, &H6, &H10, &HF7}
         Dim I As Integer
-        Dim j As Integer
 
         ' Cleared before the request so sizes from an earlier load cannot trip the stall test.
         MidiInBufferSize = 0

@@ -106,7 +106,6 @@ Module mdlMidi
                 End If
             Next
         Catch ex As Exception
-            Dim sString As String = ex.Message
         End Try
 
     End Sub
@@ -266,7 +265,6 @@ Module mdlMidi
             End If
 
         Catch ex As Exception
-            Dim sString As String = ex.Message
         End Try
 
         ' Returns False when the requested name is "None", when no device matches, or when Open
