@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Shows the raw bytes of the preset whose row number is typed in TextBox1, plus its firmware

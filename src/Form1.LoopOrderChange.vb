@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Applies edit bf0 to the selected cell: 0 moves it left, 1 moves it right, 2 flips bit 4, 3

@@ -1,9 +1,4 @@
-Imports System.Drawing.Drawing2D
-Imports System.Math
-
-
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Works out LineStatus (0 to 4) and the stereo flags in LpStereo2, then picks the

@@ -1,7 +1,4 @@
-Imports System.IO.Ports
-
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
 #Region "Sub Display"
 

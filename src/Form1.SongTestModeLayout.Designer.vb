@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     '참고: 다음 프로시저는 Windows 폼 디자이너에 필요합니다.
     '수정하려면 Windows 폼 디자이너를 사용하십시오.  

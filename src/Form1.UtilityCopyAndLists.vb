@@ -1,7 +1,4 @@
-Imports System.IO.Ports
-
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     '----Option tab----
     Private Sub MidiOutThru_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles MidiOutThru_CmbBox.SelectedIndexChanged

@@ -6,7 +6,6 @@ Imports System.ComponentModel
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Builds the MIDI device lists, control arrays and initial data; the editor panels stay hidden
