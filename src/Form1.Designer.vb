@@ -1364,17 +1364,7 @@ Partial Public Class Form1
     '======================================================================================
 
     Friend WithEvents CcF1VOn_CmbBox As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' Because these fields are declared WithEvents, any Handles clause naming one binds to
-    ''' whatever control the field currently holds. Assigning a different control moves those
-    ''' handlers to it and detaches them from the old one. Until a control is assigned the field is
-    ''' Nothing, so reading a property such as SelectedItem before then throws.
-    ''' </summary>
     Friend WithEvents CcF1VOff_CmbBox As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' Renaming one of these fields means renaming it in every Handles clause that names it, or the
-    ''' build fails.
-    ''' </summary>
     Friend WithEvents CcF2Num_CmbBox As System.Windows.Forms.ComboBox
     Friend WithEvents CcF2VOn_CmbBox As System.Windows.Forms.ComboBox
     Friend WithEvents CcF2VOff_CmbBox As System.Windows.Forms.ComboBox
@@ -1382,10 +1372,6 @@ Partial Public Class Form1
     Friend WithEvents Label88 As System.Windows.Forms.Label
     Friend WithEvents Label89 As System.Windows.Forms.Label
     Friend WithEvents Label90 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Friend access lets any code in the same assembly read or replace these boxes, not just this
-    ''' form.
-    ''' </summary>
     Friend WithEvents CcVLCh_CmbBox As System.Windows.Forms.ComboBox
     Friend WithEvents CcOLCh_CmbBox As System.Windows.Forms.ComboBox
     Friend WithEvents CcF1Ch_CmbBox As System.Windows.Forms.ComboBox

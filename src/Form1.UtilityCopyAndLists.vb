@@ -13,7 +13,7 @@ Partial Public Class Form1
     Private Sub UtilClickless_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles UtilClickless_CmbBox.SelectedIndexChanged
         UtilityChanged(1)
     End Sub
-    Private Sub UtilMuteFunction_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles UtilHoldBankDown_CmbBox.SelectedIndexChanged
+    Private Sub UtilHoldBankDown_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles UtilHoldBankDown_CmbBox.SelectedIndexChanged
         UtilityChanged(2)
     End Sub
     Private Sub UtilMutePosition_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles UtilMutePosition_CmbBox.SelectedIndexChanged
